@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Drives the real main window, shown as the program shows it, through its own controls.
 Public Class FilenameTests
     Implements IDisposable
