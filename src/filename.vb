@@ -227,7 +227,10 @@ Public Class filename
     End Sub
 
     Private Sub filename_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
-        ' Any drag-resize snaps back to the fixed main size.
-        formsize()
+        ' A drag-resize snaps back to the fixed main size. ResizeEnd also ends a move, so this
+        ' waits while the help is shown, and the key that hides it brings the main size back.
+        If Not rtb1.Visible Then
+            formsize()
+        End If
     End Sub
 End Class

@@ -94,6 +94,8 @@ Public Class FilenameTests
         Assert.True(form.rtb1.Visible)
         Assert.Contains("Press any key to return", form.rtb1.Text)
         Assert.Equal(New Drawing.Size(540, 420), form.Size)
+        Raise(form, "OnResizeEnd", EventArgs.Empty)
+        Assert.Equal(New Drawing.Size(540, 420), form.Size)
         Raise(form.rtb1, "OnKeyPress", New KeyPressEventArgs("a"c))
         Assert.False(form.rtb1.Visible)
         Assert.Equal(New Drawing.Size(420, 230), form.Size)
