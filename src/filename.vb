@@ -39,13 +39,9 @@ Public Class filename
 
     Public Sub getname()
 
-        Dim xhold, Yhold As String
-
         ' Worked example: "item" & " " & "0042" & "." & "jpg" gives "item 0042.jpg". The extension
         ' is chosen without its dot, since one is always added here.
-        xhold = txtname.Text & cbospace.Text & txtnum.Text & "." & cbotype.Text
-
-        txtall.Text = xhold
+        txtall.Text = txtname.Text & cbospace.Text & txtnum.Text & "." & cbotype.Text
 
     End Sub
 
@@ -77,7 +73,7 @@ Public Class filename
     Public Sub get4(ByVal x As Object)
 
         Dim xhold, Yhold As String
-        Dim z, q As Integer
+        Dim z As Integer
 
         xhold = Str(x)
         z = Len(xhold)
