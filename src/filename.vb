@@ -55,14 +55,14 @@ Public Class filename
 
     Private Sub butnext_Click(sender As Object, e As EventArgs) Handles butnext.Click
 
-        Dim xhold As Integer
+        Dim counter As Integer
 
         ' Val reads only leading digits, so blank or non-numeric text counts as 0 and Next gives
         ' "0001".
-        xhold = Val(txtnum.Text)
-        xhold = xhold + 1
+        counter = Val(txtnum.Text)
+        counter = counter + 1
 
-        get4(xhold)
+        get4(counter)
 
         getname()
 
@@ -72,18 +72,18 @@ Public Class filename
 
     Public Sub get4(ByVal x As Object)
 
-        Dim xhold, Yhold As String
+        Dim digits, padded As String
         Dim z As Integer
 
-        xhold = Str(x)
-        z = Len(xhold)
+        digits = Str(x)
+        z = Len(digits)
 
         If z > 1 Then
 
             ' Str gives a non-negative number a leading space where the sign would go, so " 42"
             ' becomes "42" before padding.
-            If Mid(xhold, 1, 1) = " " Then
-                xhold = Mid(xhold, 2, z - 1)
+            If Mid(digits, 1, 1) = " " Then
+                digits = Mid(digits, 2, z - 1)
                 z = z - 1
             End If
 
@@ -92,16 +92,16 @@ Public Class filename
         ' Pads the counter to four digits, so 7 gives "0007". Four or more digits pass unchanged,
         ' so Next from "9999" shows "10000".
         If z = 1 Then
-            Yhold = "000" & xhold
+            padded = "000" & digits
         ElseIf z = 2 Then
-            Yhold = "00" & xhold
+            padded = "00" & digits
         ElseIf z = 3 Then
-            Yhold = "0" & xhold
+            padded = "0" & digits
         Else
-            Yhold = xhold
+            padded = digits
         End If
 
-        txtnum.Text = Yhold
+        txtnum.Text = padded
 
     End Sub
 
@@ -124,16 +124,16 @@ Public Class filename
 
     Private Sub butprev_Click(sender As Object, e As EventArgs) Handles butprev.Click
 
-        Dim xhold As Integer
+        Dim counter As Integer
 
-        xhold = Val(txtnum.Text)
-        xhold = xhold - 1
+        counter = Val(txtnum.Text)
+        counter = counter - 1
         ' Clamped at zero so get4 only ever receives a non-negative value.
-        If xhold < 0 Then
-            xhold = 0
+        If counter < 0 Then
+            counter = 0
         End If
 
-        get4(xhold)
+        get4(counter)
 
         getname()
 
@@ -182,20 +182,20 @@ Public Class filename
 
     Public Sub loadrtb()
 
-        Dim xhold As String
+        Dim rtf As String
 
-        xhold = "{\rtf1\ansi\ansicpg1252\deff0\deflang1033{\fonttbl{\f0\fnil\fcharset0 Times New Roman;}}" & vbCrLf
-        xhold = xhold & "{\colortbl ;\red0\green0\blue0;}" & vbCrLf
-        xhold = xhold & "\viewkind4\uc1\pard\li225\ri225\cf1\b\f0\fs34 Help\cf0\b0\par" & vbCrLf
-        xhold = xhold & "\cf1\fs28  * Description: This software can help with file titles, using the computer clipboard to name and number a series of files - one at a time\par" & vbCrLf
-        xhold = xhold & " * Usage: First set up the name and the starting number such as 'New Years' writing over 'item', and '0000' and press 'clipboard' " & _
+        rtf = "{\rtf1\ansi\ansicpg1252\deff0\deflang1033{\fonttbl{\f0\fnil\fcharset0 Times New Roman;}}" & vbCrLf
+        rtf = rtf & "{\colortbl ;\red0\green0\blue0;}" & vbCrLf
+        rtf = rtf & "\viewkind4\uc1\pard\li225\ri225\cf1\b\f0\fs34 Help\cf0\b0\par" & vbCrLf
+        rtf = rtf & "\cf1\fs28  * Description: This software can help with file titles, using the computer clipboard to name and number a series of files - one at a time\par" & vbCrLf
+        rtf = rtf & " * Usage: First set up the name and the starting number such as 'New Years' writing over 'item', and '0000' and press 'clipboard' " & _
             "to load the starting point and to put it on the computer clipboard. Then 'Next' and 'Previous' will advance to the next or previous number item and also put it on the clipboard. Paste it where you need " & _
             "it using 'ctrl + v'.\par" & vbCrLf
-        xhold = xhold & " * Options - note drop down boxes that can allow you to change the file type from '.jpg' to a number of others. Or just write " & _
+        rtf = rtf & " * Options - note drop down boxes that can allow you to change the file type from '.jpg' to a number of others. Or just write " & _
             "in the file ending you wish. Also, the space between the name and number is also a drop down box choice or write in option.\par " & _
             "\par" & vbCrLf
-        xhold = xhold & " * Press any key to return to the main program}"
-        rtb1.Rtf = xhold
+        rtf = rtf & " * Press any key to return to the main program}"
+        rtb1.Rtf = rtf
 
     End Sub
 
